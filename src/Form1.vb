@@ -227,6 +227,12 @@ Public Class Form1
                     RadioButton9.Checked = True
                     RadioButton4.Checked = True
                     RadioButton8.Checked = True
+                Case "00-00-00-00-00-00-00-00-04-00-00-00-00-00-52-E0-00-00-3B-00-00-00-57-00-00-00-00-00"  'Insertキーの無効化とF1キーの無効化とF11キーの無効化
+                    RadioButton1.Checked = True
+                    RadioButton7.Checked = True
+                    RadioButton9.Checked = True
+                    RadioButton4.Checked = True
+                    RadioButton6.Checked = True
                 Case "00-00-00-00-00-00-00-00-05-00-00-00-00-00-52-E0-00-00-45-00-00-00-3B-00-00-00-57-00-00-00-00-00"  'Insertキーの無効化とNumLockキーの無効化とF1キーの無効化とF11キーの無効化
                     RadioButton1.Checked = True
                     RadioButton5.Checked = True
@@ -803,6 +809,22 @@ Public Class Form1
             'Scancode Mapキーに書き込むバイナリを作成
             Dim data = New Byte() {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, _
                                    &H2, &H0, &H0, &H0, &H0, &H0, _
+                                   &H57, &H0, &H0, &H0, _
+                                   &H0, &H0}
+            'Scancode Mapキーに書き込む
+            regKey.SetValue("Scancode Map", data)
+            regKey.Close()
+
+        ElseIf res = 11001 Then  '31:Insertキーと、F1キーと、F11キーのみを無効にする場合
+            Dim regKey_hkml As Microsoft.Win32.RegistryKey = Microsoft.Win32.RegistryKey.OpenBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Microsoft.Win32.RegistryView.Registry64)
+            Dim regKey As Microsoft.Win32.RegistryKey = regKey_hkml.CreateSubKey("SYSTEM\CurrentControlSet\Control\Keyboard Layout")
+
+            'Scancode Mapキーは「REG_BINARY」
+            'Scancode Mapキーに書き込むバイナリを作成
+            Dim data = New Byte() {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, _
+                                   &H4, &H0, &H0, &H0, &H0, &H0, _
+                                   &H52, &HE0, &H0, &H0, _
+                                   &H3B, &H0, &H0, &H0, _
                                    &H57, &H0, &H0, &H0, _
                                    &H0, &H0}
             'Scancode Mapキーに書き込む
