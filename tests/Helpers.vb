@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -95,12 +93,7 @@ Module Helpers
 
     ''' <summary>Clicks the window's button that bears this text (はい is Yes in Mono's message box).</summary>
     Sub Press(window As Form, text As String)
-        Dim all As New List(Of Control) From {window}
-        For i = 0 To Integer.MaxValue
-            If i = all.Count Then Exit For
-            all.AddRange(all(i).Controls.Cast(Of Control)())
-        Next
-        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+        window.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
     End Sub
 
     Sub Yes(window As Form)

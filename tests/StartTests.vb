@@ -2,7 +2,7 @@ Public Class StartTests
 
     <Fact>
     Sub SubMainOpensForm1WithEveryKeyEnabled()
-        Helpers.Layout().DeleteValue("Scancode Map", False)
+        Layout().DeleteValue("Scancode Map", False)
         Dim shown As Form1 = Nothing
         Dim enabled As Boolean
 
