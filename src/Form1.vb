@@ -73,6 +73,7 @@ Public Class Form1
 
         'Scancode Mapキーを開く
         Dim scancodemap As Byte() = CType(regKey.GetValue("Scancode Map"), Byte())
+        regKey.Close()
 
         ' The stored map is recognised only by an exact hex-string match. A map with the same keys
         ' in another entry order, or one written by another tool, matches no Case. In that case no
