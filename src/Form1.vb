@@ -837,7 +837,6 @@ Public Class Form1
         ' This prompt appears after every branch above, whatever res was. The map is read only at
         ' startup, so until a restart the keyboard behaves as before.
         If MessageBox.Show("設定は再起動後に有効になります。" + vbCrLf + "すぐに再起動しますか？" + vbCrLf + vbCrLf + "あとで再起動する場合は「いいえ」を選択してください。", "キルボード", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk) = Windows.Forms.DialogResult.Yes Then
-            Dim app As System.Diagnostics.Process
             Dim myProcessStartInfo As New System.Diagnostics.ProcessStartInfo
             ' /r restarts instead of shutting down, /f closes running applications without waiting
             ' for them, and /t 0 removes the countdown.
@@ -846,7 +845,7 @@ Public Class Form1
             ' CreateNoWindow only takes effect when UseShellExecute is False.
             myProcessStartInfo.UseShellExecute = False
             myProcessStartInfo.CreateNoWindow = True
-            app = System.Diagnostics.Process.Start(myProcessStartInfo)
+            System.Diagnostics.Process.Start(myProcessStartInfo)
 
         Else
 

@@ -33,14 +33,10 @@ Public Class Form2
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Dim addressText As String
-
         ' The copied address is the label's displayed text, so editing LinkLabel1.Text changes
         ' what users paste.
-        addressText = LinkLabel1.Text
-
         'クリップボードに文字列をコピーする
-        Clipboard.SetText(addressText)
+        Clipboard.SetText(LinkLabel1.Text)
 
         MessageBox.Show("Bitcoin（ビットコイン）のアドレスをコピーしました。", "キルボード",
            MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -49,12 +45,8 @@ Public Class Form2
 
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Dim addressText As String
-
-        addressText = LinkLabel2.Text
-
         'クリップボードに文字列をコピーする
-        Clipboard.SetText(addressText)
+        Clipboard.SetText(LinkLabel2.Text)
 
         MessageBox.Show("Ethereum（イーサリアム）のアドレスをコピーしました。", "キルボード",
            MessageBoxButtons.OK, MessageBoxIcon.Warning)
