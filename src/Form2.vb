@@ -1,9 +1,3 @@
-Imports System.ComponentModel
-Imports System.Resources
-
-Imports System.Runtime.InteropServices
-
-
 Public Class Form2
 
     'フォームの閉じるボタンを無効にする
