@@ -34,7 +34,6 @@ Namespace My.Resources
         
         '''<summary>
         '''  現在のスレッドの CurrentUICulture プロパティをすべてのリソース参照に対してオーバーライドします
-        '''  現在のスレッドの CurrentUICulture プロパティをオーバーライドします。
         '''</summary>
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Friend Property Culture() As Global.System.Globalization.CultureInfo
